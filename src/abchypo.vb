@@ -125,7 +125,7 @@ Public Class abchypo
             MsgBox("Value of C must be greater than 0.")
         End If
 
-        If (Sum_A_T_G_C < 100 Or Sum_A_T_G_C < 0) Then
+        If (Sum_A_T_G_C <> 100) Then
             MsgBox("Sum of A,T,G and C should be 100.")
         End If
         ' The genome is drawn by sampling from this pool, so the base ratio follows each value

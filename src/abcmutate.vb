@@ -133,9 +133,9 @@ Public Class abcmutate
             ' Each Random here is seeded from the clock, so two made within the same tick give the
             ' same draws. The Sleep calls let the clock move between seeds.
             Dim r As New Random()
-            ' Random.Next excludes its upper bound, so m runs from 1 to count-2. The last two
-            ' bases are never picked.
-            Dim m As Integer = r.Next(1, count - 1)
+            ' Random.Next excludes its upper bound, so m runs from 1 to count: any base can be
+            ' picked.
+            Dim m As Integer = r.Next(1, count + 1)
             System.Threading.Thread.Sleep(10)
             nucl_org = strArr(m)
             Dim n As New Random()

@@ -1,0 +1,61 @@
+Public Class AbcmutateTests
+    Inherits Ui
+
+    Private Shared Function Prepared(ByVal genome As String, ByVal mutation As String) As GenomeABC.abcmutate
+        Dim input As String = TempPath("input.fa")
+        IO.File.WriteAllText(input, ">genome" & vbLf & genome.Substring(0, genome.Length \ 2) & vbLf & genome.Substring(genome.Length \ 2) & vbLf)
+        Dim f As New GenomeABC.abcmutate
+        f.Show()
+        Click(f.lnklblsubmit)
+        f.OpenFileDialog1.FileName = input
+        f.TextBox1.Text = input
+        f.RadioButton5.PerformClick()
+        f.TextBox2.Text = mutation
+        f.SaveFileDialog1.FileName = TempPath("mutated.fa")
+        f.TextBox6.Text = f.SaveFileDialog1.FileName
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Run_MutatesGenome_AndWritesReads()
+        Dim random As New Random(7)
+        Dim genome As String = String.Concat(Enumerable.Range(0, 200).Select(Function(i) "ACGT"(random.Next(4))))
+        Dim f As GenomeABC.abcmutate = Prepared(genome, "10")
+        f.RadioButton1.PerformClick()
+        f.RadioButton3.PerformClick()
+        f.TextBox7.Text = "1"
+        f.TextBox8.Text = "50"
+        f.TextBox9.Text = "20"
+        f.SaveFileDialog2.FileName = TempPath("mutated-reads.fa")
+        f.TextBox3.Text = f.SaveFileDialog2.FileName
+        Assert.Equal({"New Genome Created.", "sucesss"}, Messages(Sub() f.Button1.PerformClick()))
+        Dim written As String() = IO.File.ReadAllLines(f.SaveFileDialog1.FileName)
+        Assert.Equal(">new_genome", written(0))
+        Assert.Matches("^[ACGT]{200}$", written(1))
+        Dim changed As Integer = Enumerable.Range(0, 200).Count(Function(i) genome(i) <> written(1)(i))
+        Assert.InRange(changed, 1, 20)
+        Dim reads As String() = IO.File.ReadAllLines(f.SaveFileDialog2.FileName)
+        Assert.Equal(2 * 200 \ 20, reads.Length)
+        For i As Integer = 0 To reads.Length - 1 Step 2
+            Assert.Equal(">read", reads(i))
+            Assert.Equal(20, reads(i + 1).Length)
+            Assert.Contains(reads(i + 1), written(1))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Run_CanMutateTheLastBases()
+        Dim f As GenomeABC.abcmutate = Prepared("AAAAAAAAAA", "1000")
+        f.RadioButton2.PerformClick()
+        Assert.Equal({"New Genome Created."}, Messages(Sub() f.Button1.PerformClick()))
+        Assert.NotEqual("AA", IO.File.ReadAllLines(f.SaveFileDialog1.FileName)(1).Substring(8))
+    End Sub
+
+    <Fact>
+    Public Sub Run_WithoutInputFile_SaysSo_AndWritesNothing()
+        Dim f As GenomeABC.abcmutate = Prepared("ACGTACGTAC", "10")
+        f.TextBox1.Text = ""
+        Assert.Equal({"Please select input file."}, Messages(Sub() f.Button1.PerformClick()))
+        Assert.False(IO.File.Exists(f.SaveFileDialog1.FileName))
+    End Sub
+End Class
