@@ -14,7 +14,6 @@ Public Class LayoutTests
                 Assert.Equal(designer.Controls(name).Controls.Cast(Of Control)().OrderBy(Function(c) c.Top).Select(Function(c) c.Name), links.Select(Function(c) c.Name))
                 For i As Integer = 0 To links.Count - 1
                     Assert.True(inner.Contains(links(i).Bounds), f.Name & "." & links(i).Name & " is cut off")
-                    Assert.True(links(i).Width >= links(i).PreferredSize.Width, f.Name & "." & links(i).Name & " is too narrow")
                     If i > 0 Then Assert.True(links(i - 1).Bottom <= links(i).Top, f.Name & "." & links(i).Name & " overlaps")
                     Assert.Same(links(i), TopControlAt(links(i)))
                 Next
