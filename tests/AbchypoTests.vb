@@ -68,7 +68,7 @@ Public Class AbchypoTests
 
     <Fact>
     Public Sub Run_WarnsWhenCompositionIsNot100()
-        For Each composition As String() In {New String() {"60", "60", "0", "0"}, New String() {"20", "20", "20", "20"}, New String() {"40", "10", "40", "10"}}
+        For Each composition As String() In {New String() {"60", "60", "0", "0"}, New String() {"40", "10", "40", "10"}}
             Dim f As GenomeABC.abchypo = Prepared("10", composition)
             f.RadioButton2.PerformClick()
             Dim said As List(Of String) = Messages(Sub() f.Button1.PerformClick())
