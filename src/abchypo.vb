@@ -76,62 +76,67 @@ Public Class abchypo
         Dim A As Double = 0
         If (TextBox14.Text = "") Then
         Else
-            ' The percentages are stored as Double but parsed with ToInt32, so text like "12.5"
-            ' throws FormatException.
-            A = Convert.ToInt32(TextBox14.Text)
+            ' The percentages are Doubles, so text like "12.5" is accepted.
+            A = Convert.ToDouble(TextBox14.Text)
         End If
 
         Dim T As Double = 0
         If (TextBox13.Text = "") Then
         Else
-            T = Convert.ToInt32(TextBox13.Text)
+            T = Convert.ToDouble(TextBox13.Text)
         End If
 
         Dim G As Double = 0
         If (TextBox12.Text = "") Then
         Else
-            G = Convert.ToInt32(TextBox12.Text)
+            G = Convert.ToDouble(TextBox12.Text)
         End If
 
         Dim C As Double = 0
         If (TextBox11.Text = "") Then
         Else
-            C = Convert.ToInt32(TextBox11.Text)
+            C = Convert.ToDouble(TextBox11.Text)
         End If
 
         Dim Sum_A_T_G_C As Integer = A + T + G + C
 
         If (genomeSize = 0) Then
             MsgBox("Please submit the size of genome.")
+            Exit Sub
         End If
 
         If (genomeSize < 0) Then
             MsgBox("This is not the correct value for size of a genome.")
+            Exit Sub
         End If
 
         If (A < 0) Then
             MsgBox("Value of A must be greater than 0.")
+            Exit Sub
         End If
 
         If (T < 0) Then
             MsgBox("Value of T must be greater than 0.")
+            Exit Sub
         End If
 
         If (G < 0) Then
             MsgBox("Value of G must be greater than 0. ")
+            Exit Sub
         End If
 
         If (C < 0) Then
             MsgBox("Value of C must be greater than 0.")
+            Exit Sub
         End If
 
         If (Sum_A_T_G_C <> 100) Then
             MsgBox("Sum of A,T,G and C should be 100.")
+            Exit Sub
         End If
-        ' The genome is drawn by sampling from this pool, so the base ratio follows each value
-        ' over the sum, not over 100. A=60, T=60, G=0, C=0 (sum 120) still gives about half A and
-        ' half T. Each count is a Double rounded to Integer: A=25 with size 1001 gives 250.25,
-        ' which becomes 250.
+        ' The genome is drawn by sampling from this pool, so the base ratio follows these counts.
+        ' Each count is a Double rounded to Integer: A=25 with size 1001 gives 250.25, which
+        ' becomes 250. For a genome of one or two bases every count can round to 0.
         Dim An As Integer = A * genomeSize / 100
         Dim Tn As Integer = T * genomeSize / 100
         Dim Gn As Integer = G * genomeSize / 100
@@ -163,6 +168,10 @@ Public Class abchypo
         total_seq = total_seq + char_T
         total_seq = total_seq + char_G
         total_seq = total_seq + char_C
+        If (total_seq = "") Then
+            MsgBox("This is not the correct value for size of a genome.")
+            Exit Sub
+        End If
 
         Dim items As String() = System.Text.RegularExpressions.Regex.Split(total_seq, "")
 
@@ -206,10 +215,10 @@ Public Class abchypo
         'BELOW THE CODE HAS BEEN WRITTEN FOR THE SIMULATION  OF SOLEXA SREADS.
 
         If (RadioButton1.Checked = True) Then
-            Dim coverage As Integer = 0
+            Dim coverage As Double = 0
             If (TextBox7.Text = "") Then
             Else
-                coverage = Convert.ToInt32(TextBox7.Text)
+                coverage = Convert.ToDouble(TextBox7.Text)
             End If
 
             Dim insertlength As Integer = 0
@@ -225,32 +234,47 @@ Public Class abchypo
 
             If (coverage = 0) Then
                 MsgBox("Please give coverage value. ")
+                Exit Sub
             End If
 
             If (coverage < 0) Then
                 MsgBox("Value of coverage must be greater than 0.")
+                Exit Sub
             End If
 
             If (insertlength = 0) Then
                 MsgBox("Please give insert length value. ")
+                Exit Sub
             End If
             If (insertlength < 0) Then
                 MsgBox("Value of insert length must be greater than 0.")
+                Exit Sub
             End If
 
             If (Readlength = 0) Then
                 MsgBox("Please give read length value. ")
+                Exit Sub
             End If
             If (Readlength < 0) Then
                 MsgBox("Value of read length must be greater than 0.")
+                Exit Sub
             End If
 
             If (insertlength < Readlength) Then
                 MsgBox("Insert length should be greater than read length.")
+                Exit Sub
+            End If
+            If (insertlength >= genomeSize) Then
+                MsgBox("Insert length should be less than the size of genome.")
+                Exit Sub
+            End If
+            If (RadioButton3.Checked = False And RadioButton4.Checked = False) Then
+                MsgBox("Please select the read type.")
+                Exit Sub
             End If
 
-            ' genomeSize * coverage is an Integer product and throws OverflowException past
-            ' Int32.MaxValue: 6000000 × 400 is 2.4e9. The quotient is a Double rounded to Integer.
+            ' Coverage is a Double, so text like "2.5" is accepted. The quotient is a Double
+            ' rounded to Integer.
             ' Size 10000, coverage 40 and read 100 give 4000 reads, so 8000 records in paired
             ' mode.
             Dim Totalreads As Integer = genomeSize * coverage / Readlength
@@ -262,70 +286,71 @@ Public Class abchypo
             Else
                 ' This writer also takes its path from the dialog, not from TextBox10.
                 Dim s1 As New IO.StreamWriter(SaveFileDialog2.FileName)
-                Dim anotherran As New Random
-                For u As Integer = 1 To Totalreads
-                    Dim hm As Integer = genomeSize - insertlength
-                    ' The start falls in 1 to genomeSize - insertlength - 1, so base 0 is never
-                    ' the first base of a fragment and the fragment always ends inside the genome.
-                    ' With size 1000 and insert 300, starts are 1 to 699 and the last fragment
-                    ' ends at index 998. Next throws if hm is below 1, that is, if the insert
-                    ' exceeds the genome size minus one.
-                    Dim finalrand As Integer = anotherran.Next(1, hm)
-                    Dim secondrand As Integer = finalrand + insertlength
+                Try
+                    Dim anotherran As New Random
+                    For u As Integer = 1 To Totalreads
+                        Dim hm As Integer = genomeSize - insertlength
+                        ' The start falls in 1 to genomeSize - insertlength - 1, so base 0 is never
+                        ' the first base of a fragment and the fragment always ends inside the genome.
+                        ' With size 1000 and insert 300, starts are 1 to 699 and the last fragment
+                        ' ends at index 998. Next throws if hm is below 1, that is, if the insert
+                        ' exceeds the genome size minus one.
+                        Dim finalrand As Integer = anotherran.Next(1, hm)
+                        Dim secondrand As Integer = finalrand + insertlength
 
-                    ' This always equals insertlength.
-                    Dim thirdrand As Integer = secondrand - finalrand
+                        ' This always equals insertlength.
+                        Dim thirdrand As Integer = secondrand - finalrand
 
-                    Dim new_read As String = genome.Substring(finalrand, thirdrand)
+                        Dim new_read As String = genome.Substring(finalrand, thirdrand)
 
-                    ' Mate 1 is the first Readlength bases of the fragment. Substring throws if
-                    ' Readlength exceeds insertlength.
-                    Dim newreadsecpart As String = new_read.Substring(0, Readlength)
+                        ' Mate 1 is the first Readlength bases of the fragment. Substring throws if
+                        ' Readlength exceeds insertlength.
+                        Dim newreadsecpart As String = new_read.Substring(0, Readlength)
 
-                    If (RadioButton3.Checked = True) Then
-                        ' Every single-end record gets the same header.
-                        s1.WriteLine(">read")
-                        s1.WriteLine(newreadsecpart)
-                    End If
+                        If (RadioButton3.Checked = True) Then
+                            ' Every single-end record gets the same header.
+                            s1.WriteLine(">read")
+                            s1.WriteLine(newreadsecpart)
+                        End If
 
-                    ' If neither read type is checked, the loop writes nothing and the success
-                    ' message still appears.
-                    If (RadioButton4.Checked = True) Then
+                        If (RadioButton4.Checked = True) Then
 
-                        ' Mate 2 is the reverse complement of the fragment's last Readlength
-                        ' bases. "AACG" complements to "TTGC" and reverses to "CGTT". A character
-                        ' other than A, C, G or T would be dropped, but the genome holds only
-                        ' those four.
-                        secondpart = new_read.Substring(new_read.Length - Readlength, Readlength)
-                        Dim teststring As String = ""
-                        Dim stringfin As String = ""
+                            ' Mate 2 is the reverse complement of the fragment's last Readlength
+                            ' bases. "AACG" complements to "TTGC" and reverses to "CGTT". A character
+                            ' other than A, C, G or T would be dropped, but the genome holds only
+                            ' those four.
+                            secondpart = new_read.Substring(new_read.Length - Readlength, Readlength)
+                            Dim teststring As String = ""
+                            Dim stringfin As String = ""
 
 
-                        For j As Integer = 0 To secondpart.Length - 1
-                            teststring = secondpart.Substring(j, 1)
+                            For j As Integer = 0 To secondpart.Length - 1
+                                teststring = secondpart.Substring(j, 1)
 
-                            If (teststring = "A") Then
-                                stringfin = stringfin + "T"
-                            ElseIf (teststring = "G") Then
-                                stringfin = stringfin + "C"
-                            ElseIf (teststring = "C") Then
-                                stringfin = stringfin + "G"
-                            ElseIf (teststring = "T") Then
-                                stringfin = stringfin + "A"
+                                If (teststring = "A") Then
+                                    stringfin = stringfin + "T"
+                                ElseIf (teststring = "G") Then
+                                    stringfin = stringfin + "C"
+                                ElseIf (teststring = "C") Then
+                                    stringfin = stringfin + "G"
+                                ElseIf (teststring = "T") Then
+                                    stringfin = stringfin + "A"
 
-                            End If
+                                End If
 
-                        Next
-                        Dim finaanstrings As String = StrReverse(stringfin)
-                        s1.WriteLine(">mate1")
-                        s1.WriteLine(newreadsecpart)
-                        s1.WriteLine(">mate2")
-                        s1.WriteLine(finaanstrings)
+                            Next
+                            Dim finaanstrings As String = StrReverse(stringfin)
+                            s1.WriteLine(">mate1")
+                            s1.WriteLine(newreadsecpart)
+                            s1.WriteLine(">mate2")
+                            s1.WriteLine(finaanstrings)
 
-                    End If
-                Next
-                s1.Close()
-                s1.Dispose()
+                        End If
+                    Next
+                Finally
+                    s1.Close()
+                    s1.Dispose()
+                End Try
                 MsgBox("Success!!!")
             End If
         End If

@@ -59,8 +59,8 @@ Public Class abcmutate
         End If
     End Sub
     ''' <summary>
-    ''' Hiding the box does not clear it. Button1 reads TextBox2 whatever its visibility, so a value
-    ''' typed earlier is still applied.
+    ''' Hiding the box does not clear it. Button1 skips TextBox2 while No is checked, so a value
+    ''' typed earlier is applied again only if Yes is chosen.
     ''' </summary>
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         If (RadioButton6.Checked = True) Then
@@ -78,10 +78,11 @@ Public Class abcmutate
         Dim mutation_value As Integer = 0
         ' An empty box leaves the value at 0, so the genome is written unchanged. Text that is not
         ' a whole number makes Convert.ToInt32 throw.
-        If TextBox2.Text <> "" Then
+        If TextBox2.Text <> "" And RadioButton6.Checked = False Then
             mutation_value = Convert.ToInt32(TextBox2.Text)
             If (mutation_value < 0) Then
                 MsgBox("Mutation Value can not be negative.")
+                Exit Sub
             End If
         End If
         If TextBox1.Text = "" Then
@@ -103,6 +104,7 @@ Public Class abcmutate
                 BigString = BigString + strline
             End If
         End While
+        oReadr.Close()
         Dim strArr() As String
         Dim count As Integer
         ' Splitting on an empty pattern gives one element per character plus an empty string at
@@ -162,6 +164,7 @@ Public Class abcmutate
         ' The genome is only written when an output name has been chosen.
         If TextBox6.Text = "" Then
             MsgBox("Please select the name of output file.")
+            Exit Sub
         Else
             Dim objWriter As New System.IO.StreamWriter(SaveFileDialog1.FileName)
             objWriter.WriteLine(">new_genome")
@@ -179,9 +182,8 @@ Public Class abcmutate
         If (RadioButton1.Checked = True) Then
             Dim coverage As Double = 0
             If TextBox7.Text <> "" Then
-                ' Convert.ToInt32 parses whole numbers only, even though the target is a Double.
-                ' Text like "2.5" throws.
-                coverage = Convert.ToInt32(Me.TextBox7.Text)
+                ' Coverage is a Double, so text like "2.5" is accepted.
+                coverage = Convert.ToDouble(Me.TextBox7.Text)
             End If
             Dim insert_length As Double = 0
             If TextBox8.Text <> "" Then
@@ -193,24 +195,39 @@ Public Class abcmutate
             End If
             If (coverage = 0) Then
                 MsgBox("Please give coverage value. ")
+                Exit Sub
             End If
             If (coverage < 0) Then
                 MsgBox("Value of coverage must be greater than 0.")
+                Exit Sub
             End If
             If (insert_length = 0) Then
                 MsgBox("Please give insert length value. ")
+                Exit Sub
             End If
             If (insert_length < 0) Then
                 MsgBox("Value of insert length must be greater than 0.")
+                Exit Sub
             End If
             If (read_length = 0) Then
                 MsgBox("Please give read length value. ")
+                Exit Sub
             End If
             If (read_length < 0) Then
                 MsgBox("Value of read length must be greater than 0.")
+                Exit Sub
             End If
             If (insert_length < read_length) Then
                 MsgBox("Insert length should be greater than read length")
+                Exit Sub
+            End If
+            If (insert_length >= count) Then
+                MsgBox("Insert length should be less than the size of genome.")
+                Exit Sub
+            End If
+            If (RadioButton3.Checked = False And RadioButton4.Checked = False) Then
+                MsgBox("Please select the read type.")
+                Exit Sub
             End If
             ' The read count is genome length times coverage divided by read length. For example,
             ' 5000 bases at 40x with 36-base reads gives 5555.6, which rounds to 5556.
@@ -223,63 +240,66 @@ Public Class abcmutate
                 Exit Sub
             End If
             Dim str_writer As New System.IO.StreamWriter(SaveFileDialog2.FileName)
-            Dim r1 As New Random()
-            For p As Integer = 1 To no_of_reads
-                ' start is the last usable fragment offset plus one, passed as the exclusive bound
-                ' to Next.
-                Dim start As Integer = count - si
-                Dim l As Integer = r1.Next(1, start)
-                Dim end_pos As Integer = l + si
-                Dim piece As Integer = end_pos - l
-                ' The fragment is always si characters long, because end_pos - l equals si. seq is
-                ' 0-based, so l from 1 to start-1 keeps l + si at or below count - 1. Random.Next
-                ' throws when start is below 1, so the insert length must be shorter than the
-                ' genome.
-                Dim seq1 As String = seq.Substring(l, piece)
-                ' Mate 1 is the first read_length bases of the fragment. Substring throws if
-                ' read_length exceeds the insert length.
-                Dim mate_1 As String = seq1.Substring(0, CType(read_length, Integer))
-                ' Neither read-type button is checked by default. If neither is chosen, the loop
-                ' runs but writes nothing.
-                If (RadioButton3.Checked = True) Then
-                    str_writer.WriteLine(">read")
-                    str_writer.WriteLine(mate_1)
-                End If
-                If (RadioButton4.Checked = True) Then
-                    ' Mate 2 starts from the last read_length bases of the fragment. It is then
-                    ' complemented and reversed, so it reads from the other end of the fragment.
-                    read_value = seq1.Substring(CType(seq1.Length - read_length, Integer), CType(read_length, Integer))
-                    Dim read_val As String = ""
-                    Dim opp_rev As String = ""
-                    ' Only A, C, G and T are complemented. Any other character, including
-                    ' lowercase bases, is dropped, so mate 2 can come out shorter than mate 1.
-                    For q As Integer = 0 To read_value.Length - 1
-                        read_val = read_value.Substring(q, 1)
-                        If (read_val = "A") Then
-                            opp_rev = opp_rev + "T"
-                        Else
-                            If (read_val = "G") Then
-                                opp_rev = opp_rev + "C"
+            Try
+                Dim r1 As New Random()
+                For p As Integer = 1 To no_of_reads
+                    ' start is the last usable fragment offset plus one, passed as the exclusive bound
+                    ' to Next.
+                    Dim start As Integer = count - si
+                    Dim l As Integer = r1.Next(1, start)
+                    Dim end_pos As Integer = l + si
+                    Dim piece As Integer = end_pos - l
+                    ' The fragment is always si characters long, because end_pos - l equals si. seq is
+                    ' 0-based, so l from 1 to start-1 keeps l + si at or below count - 1. Random.Next
+                    ' throws when start is below 1, so the insert length must be shorter than the
+                    ' genome.
+                    Dim seq1 As String = seq.Substring(l, piece)
+                    ' Mate 1 is the first read_length bases of the fragment. Substring throws if
+                    ' read_length exceeds the insert length.
+                    Dim mate_1 As String = seq1.Substring(0, CType(read_length, Integer))
+                    If (RadioButton3.Checked = True) Then
+                        str_writer.WriteLine(">read")
+                        str_writer.WriteLine(mate_1)
+                    End If
+                    If (RadioButton4.Checked = True) Then
+                        ' Mate 2 starts from the last read_length bases of the fragment. It is then
+                        ' complemented and reversed, so it reads from the other end of the fragment.
+                        read_value = seq1.Substring(CType(seq1.Length - read_length, Integer), CType(read_length, Integer))
+                        Dim read_val As String = ""
+                        Dim opp_rev As String = ""
+                        ' Lowercase bases are complemented as uppercase ones. Any other character, such
+                        ' as N, is kept as it is, so mate 2 is as long as mate 1.
+                        For q As Integer = 0 To read_value.Length - 1
+                            read_val = read_value.Substring(q, 1).ToUpper()
+                            If (read_val = "A") Then
+                                opp_rev = opp_rev + "T"
                             Else
-                                If (read_val = "C") Then
-                                    opp_rev = opp_rev + "G"
+                                If (read_val = "G") Then
+                                    opp_rev = opp_rev + "C"
                                 Else
-                                    If (read_val = "T") Then
-                                        opp_rev = opp_rev + "A"
+                                    If (read_val = "C") Then
+                                        opp_rev = opp_rev + "G"
+                                    Else
+                                        If (read_val = "T") Then
+                                            opp_rev = opp_rev + "A"
+                                        Else
+                                            opp_rev = opp_rev + read_val
+                                        End If
                                     End If
                                 End If
                             End If
-                        End If
-                    Next q
-                    Dim mate_2 As String = StrReverse(opp_rev)
-                    str_writer.WriteLine(">mate1")
-                    str_writer.WriteLine(mate_1)
-                    str_writer.WriteLine(">mate2")
-                    str_writer.WriteLine(mate_2)
-                End If
-            Next p
-            str_writer.Close()
-            str_writer.Dispose()
+                        Next q
+                        Dim mate_2 As String = StrReverse(opp_rev)
+                        str_writer.WriteLine(">mate1")
+                        str_writer.WriteLine(mate_1)
+                        str_writer.WriteLine(">mate2")
+                        str_writer.WriteLine(mate_2)
+                    End If
+                Next p
+            Finally
+                str_writer.Close()
+                str_writer.Dispose()
+            End Try
             MsgBox("sucesss")
         End If
     End Sub

@@ -57,22 +57,49 @@ Public Class AbchypoTests
         Next
     End Sub
 
+    ''' <summary>Each case: genome size, every base's %, the genome file's name, the one message.</summary>
     <Fact>
-    Public Sub Run_EmptyFields_GiveTheirMessages_AndNoGenomeIsWritten()
-        Dim f As GenomeABC.abchypo = Prepared("", {"", "", "", ""})
-        f.RadioButton2.PerformClick()
-        f.SaveFileDialog1.FileName = TempPath("never.fa")
-        Assert.Equal({"Please submit the size of genome.", "Sum of A,T,G and C should be 100.", "Please give a output file name."}, Messages(Sub() f.Button1.PerformClick()))
-        Assert.False(IO.File.Exists(f.SaveFileDialog1.FileName))
+    Public Sub Run_InvalidGenomeInputs_StopWithTheirMessage()
+        For Each c As String() In {New String() {"", "", "never.fa", "Please submit the size of genome."}, New String() {"1", "25", "never.fa", "This is not the correct value for size of a genome."}, New String() {"10", "25", "", "Please give a output file name."}}
+            Dim f As GenomeABC.abchypo = Prepared(c(0), {c(1), c(1), c(1), c(1)})
+            f.RadioButton2.PerformClick()
+            f.SaveFileDialog1.FileName = TempPath("never.fa")
+            f.TextBox6.Text = c(2)
+            Assert.Equal({c(3)}, Messages(Sub() f.Button1.PerformClick()))
+            Assert.False(IO.File.Exists(f.SaveFileDialog1.FileName))
+        Next
     End Sub
 
     <Fact>
-    Public Sub Run_WarnsWhenCompositionIsNot100()
-        For Each composition As String() In {New String() {"60", "60", "0", "0"}, New String() {"40", "10", "40", "10"}}
+    Public Sub Run_StopsWhenCompositionIsNot100_AcceptsFractions()
+        For Each composition As String() In {New String() {"60", "60", "0", "0"}, New String() {"12.5", "37.5", "25", "25"}}
             Dim f As GenomeABC.abchypo = Prepared("10", composition)
             f.RadioButton2.PerformClick()
+            f.SaveFileDialog1.FileName = TempPath("hypo.fa")
+            f.TextBox6.Text = f.SaveFileDialog1.FileName
             Dim said As List(Of String) = Messages(Sub() f.Button1.PerformClick())
-            Assert.Equal(composition.Sum(Function(v) CInt(v)) <> 100, said.Contains("Sum of A,T,G and C should be 100."))
+            Dim over As Boolean = composition(0) = "60"
+            Assert.Equal(If(over, "Sum of A,T,G and C should be 100.", "Genome is prepared."), said.Single())
+            Assert.Equal(Not over, IO.File.Exists(f.SaveFileDialog1.FileName))
+        Next
+    End Sub
+
+    ''' <summary>Each case: insert length, read length, whether a read type is chosen, the message after the genome's.</summary>
+    <Fact>
+    Public Sub Run_InvalidReadInputs_StopWithTheirMessage()
+        For Each c As String() In {New String() {"50", "", "paired", "Please give read length value. "}, New String() {"50", "60", "paired", "Insert length should be greater than read length."}, New String() {"200", "20", "paired", "Insert length should be less than the size of genome."}, New String() {"50", "20", "", "Please select the read type."}}
+            Dim f As GenomeABC.abchypo = Prepared("100", {"25", "25", "25", "25"})
+            f.SaveFileDialog1.FileName = TempPath("hypo.fa")
+            f.TextBox6.Text = f.SaveFileDialog1.FileName
+            f.RadioButton1.PerformClick()
+            If c(2) <> "" Then f.RadioButton4.PerformClick()
+            f.TextBox7.Text = "2"
+            f.TextBox8.Text = c(0)
+            f.TextBox9.Text = c(1)
+            f.SaveFileDialog2.FileName = TempPath("hypo-reads.fa")
+            f.TextBox10.Text = f.SaveFileDialog2.FileName
+            Assert.Equal({"Genome is prepared.", c(3)}, Messages(Sub() f.Button1.PerformClick()))
+            Assert.False(IO.File.Exists(f.SaveFileDialog2.FileName))
         Next
     End Sub
 End Class

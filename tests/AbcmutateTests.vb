@@ -58,4 +58,31 @@ Public Class AbcmutateTests
         Assert.Equal({"Please select input file."}, Messages(Sub() f.Button1.PerformClick()))
         Assert.False(IO.File.Exists(f.SaveFileDialog1.FileName))
     End Sub
+
+    <Fact>
+    Public Sub Run_WithNoMutationChosen_KeepsTheGenome()
+        Dim f As GenomeABC.abcmutate = Prepared("ACGTACGTAC", "1000")
+        f.RadioButton6.PerformClick()
+        f.RadioButton2.PerformClick()
+        Assert.Equal({"New Genome Created."}, Messages(Sub() f.Button1.PerformClick()))
+        Assert.Equal("ACGTACGTAC", IO.File.ReadAllLines(f.SaveFileDialog1.FileName)(1))
+    End Sub
+
+    ''' <summary>Each case: the genome file's name, insert length, read length, whether a read type is chosen, the messages.</summary>
+    <Fact>
+    Public Sub Run_InvalidReadInputs_StopWithTheirMessage()
+        For Each c As String() In {New String() {"", "50", "20", "single", "Please select the name of output file."}, New String() {"named", "50", "", "single", "New Genome Created.", "Please give read length value. "}, New String() {"named", "20", "30", "single", "New Genome Created.", "Insert length should be greater than read length"}, New String() {"named", "100", "20", "single", "New Genome Created.", "Insert length should be less than the size of genome."}, New String() {"named", "50", "20", "", "New Genome Created.", "Please select the read type."}}
+            Dim f As GenomeABC.abcmutate = Prepared(String.Concat(Enumerable.Repeat("ACGTACGTAC", 10)), "0")
+            f.TextBox6.Text = c(0)
+            f.RadioButton1.PerformClick()
+            If c(3) <> "" Then f.RadioButton3.PerformClick()
+            f.TextBox7.Text = "1"
+            f.TextBox8.Text = c(1)
+            f.TextBox9.Text = c(2)
+            f.SaveFileDialog2.FileName = TempPath("mutated-reads.fa")
+            f.TextBox3.Text = f.SaveFileDialog2.FileName
+            Assert.Equal(c.Skip(4), Messages(Sub() f.Button1.PerformClick()))
+            Assert.False(IO.File.Exists(f.SaveFileDialog2.FileName))
+        Next
+    End Sub
 End Class

@@ -22,8 +22,11 @@ Public MustInherit Class Ui
                                     Next
                                 End Sub
         closer.Start()
-        action()
-        closer.Stop()
+        Try
+            action()
+        Finally
+            closer.Stop()
+        End Try
         Return seen
     End Function
 
