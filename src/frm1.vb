@@ -137,12 +137,13 @@ Public Class frm1
     End Function
 
     ''' <summary>
-    ''' Complemented and reversed as ABChypo makes mate 2: characters other than A, C, G and T are dropped.
+    ''' Complemented and reversed as ABCmutate makes mate 2: characters other than A, C, G and T, such
+    ''' as N, are kept as they are.
     ''' </summary>
     Private Function ReverseComplement(ByVal contig As String) As String
         Dim complement As New System.Text.StringBuilder
         For Each c As Char In contig
-            If "ATGC".IndexOf(c) >= 0 Then complement.Append("TACG"("ATGC".IndexOf(c)))
+            complement.Append(If("ATGC".IndexOf(c) >= 0, "TACG"("ATGC".IndexOf(c)), c))
         Next
         Return StrReverse(complement.ToString())
     End Function

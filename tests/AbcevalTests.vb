@@ -13,7 +13,8 @@ Public Class AbcevalTests
         Dim random As New Random(3)
         Dim reference As String = String.Concat(Enumerable.Range(0, 400).Select(Function(i) "ACGT"(random.Next(4))))
         Dim exact As String = reference.Substring(0, 100)
-        Dim reversed As String = ReverseComplement(reference.Substring(150, 60))
+        ' An N in the reversed contig stays one mismatch: its base 14 is base 45 of the other strand.
+        Dim reversed As String = ReverseComplement(reference.Substring(150, 60)).Remove(14, 1).Insert(14, "N")
         ' Two substitutions, both in the first 20 bases: the stretch at base 20 still matches.
         Dim substituted As Char() = reference.Substring(250, 40).ToCharArray()
         For Each k As Integer In {3, 10}
@@ -31,8 +32,8 @@ Public Class AbcevalTests
         f.SaveFileDialog1.FileName = TempPath("eval.txt")
         f.TextBox3.Text = f.SaveFileDialog1.FileName
         ' Lengths 100, 60, 40, 30 (230 in all): 100 + 60 passes half, so N50 is 60. 200 of the
-        ' 400 reference bases are covered; 2 of the 200 placed bases mismatch.
-        Dim expected As String() = {"N50 contig length: 60", "Genome covered (%): 50", "Error rate (%): 1"}
+        ' 400 reference bases are covered; 3 of the 200 placed bases mismatch.
+        Dim expected As String() = {"N50 contig length: 60", "Genome covered (%): 50", "Error rate (%): 1.5"}
         Assert.Equal({String.Join(vbCrLf, expected)}, Messages(Sub() f.Button1.PerformClick()))
         Assert.Equal(expected, IO.File.ReadAllLines(f.SaveFileDialog1.FileName))
     End Sub
