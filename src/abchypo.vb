@@ -1,7 +1,3 @@
-Imports System.Threading
-Imports System.Math
-Imports System.IO
-
 Public Class abchypo
     ''' <summary>
     ''' FileOk fires only on confirmation, so a cancelled dialog leaves the text box as it was.

@@ -1,4 +1,3 @@
-Imports System.IO
 Public Class abcmutate
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' The pattern *.* lists every file, whatever the filter label says.
