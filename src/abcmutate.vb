@@ -121,9 +121,7 @@ Public Class abcmutate
         Dim num As Integer = nucleotides.Length
         ' The result is the number of positions to mutate, rounded to the nearest integer. For
         ' example, 1234 bases at 5% gives 61.7, which rounds to 62 draws.
-        Dim gen_length As Integer = CType(count * mutation_value / 100, Integer)
-        Dim nucl_org As String = ""
-        Dim nucl_mut As String = ""
+        Dim gen_length As Integer = count * mutation_value / 100
         ' VB bounds are inclusive, so these arrays have gen_length + 1 slots. Slot 0 is never
         ' filled or used as a target.
         Dim index(gen_length) As Integer
@@ -138,23 +136,21 @@ Public Class abcmutate
             ' picked.
             Dim m As Integer = r.Next(1, count + 1)
             System.Threading.Thread.Sleep(10)
-            nucl_org = strArr(m)
             Dim n As New Random()
             ' The new base is drawn from all four, so it can equal the original one. The same
             ' position can also be drawn more than once. Either way, fewer than gen_length bases
             ' may actually change.
             Dim pos As Integer = n.Next(0, num)
             System.Threading.Thread.Sleep(10)
-            nucl_mut = nucleotides(pos)
             index(i) = m
-            nucl(i) = nucl_mut
+            nucl(i) = nucleotides(pos)
         Next i
         ' Only index is sorted, so index(j) and nucl(j) no longer pair up. This does not matter
         ' because every nucl entry is an independent random base. Slot 0 keeps its 0, since every
         ' m is at least 1.
         Array.Sort(index)
-        ' nucl.Length - 1 equals gen_length, so slot 0 is skipped here as well.
-        For j As Integer = 1 To nucl.Length - 1
+        ' Slot 0 is skipped here as well.
+        For j As Integer = 1 To gen_length
             strArr(index(j)) = nucl(j)
         Next j
         ' seq is only filled while the genome is written below. The read simulation samples from
@@ -184,11 +180,11 @@ Public Class abcmutate
                 ' Coverage is a Double, so text like "2.5" is accepted.
                 coverage = Convert.ToDouble(Me.TextBox7.Text)
             End If
-            Dim insert_length As Double = 0
+            Dim insert_length As Integer = 0
             If TextBox8.Text <> "" Then
                 insert_length = Convert.ToInt32(Me.TextBox8.Text)
             End If
-            Dim read_length As Double = 0
+            Dim read_length As Integer = 0
             If TextBox9.Text <> "" Then
                 read_length = Convert.ToInt32(Me.TextBox9.Text)
             End If
@@ -230,9 +226,7 @@ Public Class abcmutate
             End If
             ' The read count is genome length times coverage divided by read length. For example,
             ' 5000 bases at 40x with 36-base reads gives 5555.6, which rounds to 5556.
-            Dim no_of_reads As Integer = CType(((count * coverage) / read_length), Integer)
-            Dim ep As Integer = CType(read_length, Integer)
-            Dim si As Integer = CType(insert_length, Integer)
+            Dim no_of_reads As Integer = count * coverage / read_length
             Dim read_value As String = ""
             If TextBox3.Text = "" Then
                 MsgBox("Please select a output filename for reads.")
@@ -244,18 +238,15 @@ Public Class abcmutate
                 For p As Integer = 1 To no_of_reads
                     ' start is the last usable fragment offset plus one, passed as the exclusive bound
                     ' to Next.
-                    Dim start As Integer = count - si
+                    Dim start As Integer = count - insert_length
                     Dim l As Integer = r1.Next(1, start)
-                    Dim end_pos As Integer = l + si
-                    Dim piece As Integer = end_pos - l
-                    ' The fragment is always si characters long, because end_pos - l equals si. seq is
-                    ' 0-based, so l from 1 to start-1 keeps l + si at or below count - 1. Random.Next
-                    ' throws when start is below 1, so the insert length must be shorter than the
-                    ' genome.
-                    Dim seq1 As String = seq.Substring(l, piece)
+                    ' The fragment is always insert_length characters long. seq is 0-based, so l from
+                    ' 1 to start-1 keeps l + insert_length at or below count - 1. Random.Next throws
+                    ' when start is below 1, so the insert length must be shorter than the genome.
+                    Dim seq1 As String = seq.Substring(l, insert_length)
                     ' Mate 1 is the first read_length bases of the fragment. Substring throws if
                     ' read_length exceeds the insert length.
-                    Dim mate_1 As String = seq1.Substring(0, CType(read_length, Integer))
+                    Dim mate_1 As String = seq1.Substring(0, read_length)
                     If (RadioButton3.Checked = True) Then
                         str_writer.WriteLine(">read")
                         str_writer.WriteLine(mate_1)
@@ -263,7 +254,7 @@ Public Class abcmutate
                     If (RadioButton4.Checked = True) Then
                         ' Mate 2 starts from the last read_length bases of the fragment. It is then
                         ' complemented and reversed, so it reads from the other end of the fragment.
-                        read_value = seq1.Substring(CType(seq1.Length - read_length, Integer), CType(read_length, Integer))
+                        read_value = seq1.Substring(seq1.Length - read_length, read_length)
                         Dim read_val As String = ""
                         Dim opp_rev As String = ""
                         ' Lowercase bases are complemented as uppercase ones. Any other character, such
