@@ -138,25 +138,21 @@ Public Class abchypo
         Dim Gn As Integer = G * genomeSize / 100
         Dim Cn As Integer = C * genomeSize / 100
 
-        Dim character As Char = "A"
         Dim char_A As String = ""
         For i As Integer = 1 To An
-            char_A = char_A + character
+            char_A = char_A + "A"
         Next
-        Dim character1 As Char = "T"
         Dim char_T As String = ""
         For i As Integer = 1 To Tn
-            char_T = char_T + character1
+            char_T = char_T + "T"
         Next
-        Dim character2 As Char = "G"
         Dim char_G As String = ""
         For i As Integer = 1 To Gn
-            char_G = char_G + character2
+            char_G = char_G + "G"
         Next
-        Dim character3 As Char = "C"
         Dim char_C As String = ""
         For i As Integer = 1 To Cn
-            char_C = char_C + character3
+            char_C = char_C + "C"
         Next
 
         Dim total_seq As String = ""
@@ -292,12 +288,8 @@ Public Class abchypo
                         ' ends at index 998. Next throws if hm is below 1, that is, if the insert
                         ' exceeds the genome size minus one.
                         Dim finalrand As Integer = anotherran.Next(1, hm)
-                        Dim secondrand As Integer = finalrand + insertlength
 
-                        ' This always equals insertlength.
-                        Dim thirdrand As Integer = secondrand - finalrand
-
-                        Dim new_read As String = genome.Substring(finalrand, thirdrand)
+                        Dim new_read As String = genome.Substring(finalrand, insertlength)
 
                         ' Mate 1 is the first Readlength bases of the fragment. Substring throws if
                         ' Readlength exceeds insertlength.
