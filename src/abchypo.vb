@@ -271,7 +271,7 @@ Public Class abchypo
             ' mode.
             Dim Totalreads As Integer = genomeSize * coverage / Readlength
 
-            Dim secondpart As String = ""
+            Dim fragment_end As String = ""
 
             If (TextBox10.Text = "") Then
                 MsgBox("Please give a output file name for reads.")
@@ -281,24 +281,24 @@ Public Class abchypo
                 Try
                     Dim anotherran As New Random
                     For u As Integer = 1 To Totalreads
-                        Dim hm As Integer = genomeSize - insertlength
+                        Dim offset_bound As Integer = genomeSize - insertlength
                         ' The start falls in 1 to genomeSize - insertlength - 1, so base 0 is never
                         ' the first base of a fragment and the fragment always ends inside the genome.
                         ' With size 1000 and insert 300, starts are 1 to 699 and the last fragment
-                        ' ends at index 998. Next throws if hm is below 1, that is, if the insert
-                        ' exceeds the genome size minus one.
-                        Dim finalrand As Integer = anotherran.Next(1, hm)
+                        ' ends at index 998. Next throws if offset_bound is below 1, that is, if the
+                        ' insert exceeds the genome size minus one.
+                        Dim offset As Integer = anotherran.Next(1, offset_bound)
 
-                        Dim new_read As String = genome.Substring(finalrand, insertlength)
+                        Dim fragment As String = genome.Substring(offset, insertlength)
 
                         ' Mate 1 is the first Readlength bases of the fragment. Substring throws if
                         ' Readlength exceeds insertlength.
-                        Dim newreadsecpart As String = new_read.Substring(0, Readlength)
+                        Dim mate_1 As String = fragment.Substring(0, Readlength)
 
                         If (RadioButton3.Checked = True) Then
                             ' Every single-end record gets the same header.
                             s1.WriteLine(">read")
-                            s1.WriteLine(newreadsecpart)
+                            s1.WriteLine(mate_1)
                         End If
 
                         If (RadioButton4.Checked = True) Then
@@ -307,31 +307,31 @@ Public Class abchypo
                             ' bases. "AACG" complements to "TTGC" and reverses to "CGTT". A character
                             ' other than A, C, G or T would be dropped, but the genome holds only
                             ' those four.
-                            secondpart = new_read.Substring(new_read.Length - Readlength, Readlength)
-                            Dim teststring As String = ""
-                            Dim stringfin As String = ""
+                            fragment_end = fragment.Substring(fragment.Length - Readlength, Readlength)
+                            Dim base As String = ""
+                            Dim complement As String = ""
 
 
-                            For j As Integer = 0 To secondpart.Length - 1
-                                teststring = secondpart.Substring(j, 1)
+                            For j As Integer = 0 To fragment_end.Length - 1
+                                base = fragment_end.Substring(j, 1)
 
-                                If (teststring = "A") Then
-                                    stringfin = stringfin + "T"
-                                ElseIf (teststring = "G") Then
-                                    stringfin = stringfin + "C"
-                                ElseIf (teststring = "C") Then
-                                    stringfin = stringfin + "G"
-                                ElseIf (teststring = "T") Then
-                                    stringfin = stringfin + "A"
+                                If (base = "A") Then
+                                    complement = complement + "T"
+                                ElseIf (base = "G") Then
+                                    complement = complement + "C"
+                                ElseIf (base = "C") Then
+                                    complement = complement + "G"
+                                ElseIf (base = "T") Then
+                                    complement = complement + "A"
 
                                 End If
 
                             Next
-                            Dim finaanstrings As String = StrReverse(stringfin)
+                            Dim mate_2 As String = StrReverse(complement)
                             s1.WriteLine(">mate1")
-                            s1.WriteLine(newreadsecpart)
+                            s1.WriteLine(mate_1)
                             s1.WriteLine(">mate2")
-                            s1.WriteLine(finaanstrings)
+                            s1.WriteLine(mate_2)
 
                         End If
                     Next

@@ -121,14 +121,14 @@ Public Class abcmutate
         Dim num As Integer = nucleotides.Length
         ' The result is the number of positions to mutate, rounded to the nearest integer. For
         ' example, 1234 bases at 5% gives 61.7, which rounds to 62 draws.
-        Dim gen_length As Integer = count * mutation_value / 100
-        ' VB bounds are inclusive, so these arrays have gen_length + 1 slots. Slot 0 is never
+        Dim mutation_count As Integer = count * mutation_value / 100
+        ' VB bounds are inclusive, so these arrays have mutation_count + 1 slots. Slot 0 is never
         ' filled or used as a target.
-        Dim index(gen_length) As Integer
-        Dim nucl(gen_length) As String
-        ' One position and one replacement base are drawn per mutation, so gen_length mutations
-        ' means gen_length rounds of draws.
-        For i As Integer = 1 To gen_length
+        Dim index(mutation_count) As Integer
+        Dim nucl(mutation_count) As String
+        ' One position and one replacement base are drawn per mutation, so mutation_count mutations
+        ' means mutation_count rounds of draws.
+        For i As Integer = 1 To mutation_count
             ' Each Random here is seeded from the clock, so two made within the same tick give the
             ' same draws. The Sleep calls let the clock move between seeds.
             Dim r As New Random()
@@ -138,7 +138,7 @@ Public Class abcmutate
             System.Threading.Thread.Sleep(10)
             Dim n As New Random()
             ' The new base is drawn from all four, so it can equal the original one. The same
-            ' position can also be drawn more than once. Either way, fewer than gen_length bases
+            ' position can also be drawn more than once. Either way, fewer than mutation_count bases
             ' may actually change.
             Dim pos As Integer = n.Next(0, num)
             System.Threading.Thread.Sleep(10)
@@ -150,7 +150,7 @@ Public Class abcmutate
         ' m is at least 1.
         Array.Sort(index)
         ' Slot 0 is skipped here as well.
-        For j As Integer = 1 To gen_length
+        For j As Integer = 1 To mutation_count
             strArr(index(j)) = nucl(j)
         Next j
         ' seq is only filled while the genome is written below. The read simulation samples from
@@ -227,7 +227,7 @@ Public Class abcmutate
             ' The read count is genome length times coverage divided by read length. For example,
             ' 5000 bases at 40x with 36-base reads gives 5555.6, which rounds to 5556.
             Dim no_of_reads As Integer = count * coverage / read_length
-            Dim read_value As String = ""
+            Dim fragment_end As String = ""
             If TextBox3.Text = "" Then
                 MsgBox("Please select a output filename for reads.")
                 Exit Sub
@@ -236,17 +236,18 @@ Public Class abcmutate
             Try
                 Dim r1 As New Random()
                 For p As Integer = 1 To no_of_reads
-                    ' start is the last usable fragment offset plus one, passed as the exclusive bound
-                    ' to Next.
-                    Dim start As Integer = count - insert_length
-                    Dim l As Integer = r1.Next(1, start)
-                    ' The fragment is always insert_length characters long. seq is 0-based, so l from
-                    ' 1 to start-1 keeps l + insert_length at or below count - 1. Random.Next throws
-                    ' when start is below 1, so the insert length must be shorter than the genome.
-                    Dim seq1 As String = seq.Substring(l, insert_length)
+                    ' offset_bound is the last usable fragment offset plus one, passed as the
+                    ' exclusive bound to Next.
+                    Dim offset_bound As Integer = count - insert_length
+                    Dim offset As Integer = r1.Next(1, offset_bound)
+                    ' The fragment is always insert_length characters long. seq is 0-based, so an
+                    ' offset from 1 to offset_bound - 1 keeps offset + insert_length at or below
+                    ' count - 1. Random.Next throws when offset_bound is below 1, so the insert
+                    ' length must be shorter than the genome.
+                    Dim fragment As String = seq.Substring(offset, insert_length)
                     ' Mate 1 is the first read_length bases of the fragment. Substring throws if
                     ' read_length exceeds the insert length.
-                    Dim mate_1 As String = seq1.Substring(0, read_length)
+                    Dim mate_1 As String = fragment.Substring(0, read_length)
                     If (RadioButton3.Checked = True) Then
                         str_writer.WriteLine(">read")
                         str_writer.WriteLine(mate_1)
@@ -254,32 +255,32 @@ Public Class abcmutate
                     If (RadioButton4.Checked = True) Then
                         ' Mate 2 starts from the last read_length bases of the fragment. It is then
                         ' complemented and reversed, so it reads from the other end of the fragment.
-                        read_value = seq1.Substring(seq1.Length - read_length, read_length)
-                        Dim read_val As String = ""
-                        Dim opp_rev As String = ""
+                        fragment_end = fragment.Substring(fragment.Length - read_length, read_length)
+                        Dim base As String = ""
+                        Dim complement As String = ""
                         ' Lowercase bases are complemented as uppercase ones. Any other character, such
                         ' as N, is kept as it is, so mate 2 is as long as mate 1.
-                        For q As Integer = 0 To read_value.Length - 1
-                            read_val = read_value.Substring(q, 1).ToUpper()
-                            If (read_val = "A") Then
-                                opp_rev = opp_rev + "T"
+                        For q As Integer = 0 To fragment_end.Length - 1
+                            base = fragment_end.Substring(q, 1).ToUpper()
+                            If (base = "A") Then
+                                complement = complement + "T"
                             Else
-                                If (read_val = "G") Then
-                                    opp_rev = opp_rev + "C"
+                                If (base = "G") Then
+                                    complement = complement + "C"
                                 Else
-                                    If (read_val = "C") Then
-                                        opp_rev = opp_rev + "G"
+                                    If (base = "C") Then
+                                        complement = complement + "G"
                                     Else
-                                        If (read_val = "T") Then
-                                            opp_rev = opp_rev + "A"
+                                        If (base = "T") Then
+                                            complement = complement + "A"
                                         Else
-                                            opp_rev = opp_rev + read_val
+                                            complement = complement + base
                                         End If
                                     End If
                                 End If
                             End If
                         Next q
-                        Dim mate_2 As String = StrReverse(opp_rev)
+                        Dim mate_2 As String = StrReverse(complement)
                         str_writer.WriteLine(">mate1")
                         str_writer.WriteLine(mate_1)
                         str_writer.WriteLine(">mate2")
