@@ -118,10 +118,10 @@ Public Class frm1
     Private Function Offsets(ByVal reference As String, ByVal index As Dictionary(Of String, List(Of Integer)), ByVal strand As String) As HashSet(Of Integer)
         Dim found As New HashSet(Of Integer)
         Dim seed As Integer = Math.Min(20, strand.Length)
-        For s As Integer = 0 To strand.Length - seed Step 20
+        For s As Integer = 0 To strand.Length - seed Step seed
             Dim hits As New List(Of Integer)
             If seed = 20 Then
-                index.TryGetValue(strand.Substring(s, 20), hits)
+                index.TryGetValue(strand.Substring(s, seed), hits)
             Else
                 Dim p As Integer = reference.IndexOf(strand, StringComparison.Ordinal)
                 While p >= 0
