@@ -45,10 +45,15 @@ Public Class AbcmutateTests
 
     <Fact>
     Public Sub Run_CanMutateTheLastBases()
-        Dim f As GenomeABC.abcmutate = Prepared("AAAAAAAAAA", "1000")
+        ' Each run leaves the last two bases "AA" by chance one time in 16, so up to five runs are taken.
+        Dim f As GenomeABC.abcmutate = Prepared("AAA", "1000")
         f.RadioButton2.PerformClick()
-        Assert.Equal({"New Genome Created."}, Messages(Sub() f.Button1.PerformClick()))
-        Assert.NotEqual("AA", IO.File.ReadAllLines(f.SaveFileDialog1.FileName)(1).Substring(8))
+        Dim tails As New List(Of String)
+        For run As Integer = 1 To 5
+            Assert.Equal({"New Genome Created."}, Messages(Sub() f.Button1.PerformClick()))
+            tails.Add(IO.File.ReadAllLines(f.SaveFileDialog1.FileName)(1).Substring(1))
+        Next
+        Assert.Contains(tails, Function(t) t <> "AA")
     End Sub
 
     <Fact>
